@@ -176,10 +176,12 @@ Namespace DevComponents.DotNetBar.Controls
         Public ReadOnly Property Style As New ElementStyle
         Public Property TitleImage As Image
 
-        ' The title bar takes the top of the panel, so each control is placed below it.
-        Protected Overrides Sub OnControlAdded(ByVal e As ControlEventArgs)
-            e.Control.Top += TitleHeight
-            MyBase.OnControlAdded(e)
+        ' The title bar takes the top of the panel, so once the form is built each control moves below it.
+        Protected Overrides Sub OnCreateControl()
+            For Each child As Control In Controls
+                child.Top += TitleHeight
+            Next
+            MyBase.OnCreateControl()
         End Sub
 
         Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
