@@ -73,7 +73,7 @@ Namespace DevComponents.DotNetBar
     ''' <summary>Shows a control's balloon text when the mouse rests on it.</summary>
     Public Class BalloonTip
         Inherits Component
-        Private ReadOnly tip As New ToolTip()
+        Private ReadOnly tip As New ToolTip() With {.ShowAlways = True}
         Public Property CaptionIcon As Icon
         Public Property CaptionImage As Image
         Public Property Style As eBallonStyle
