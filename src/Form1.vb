@@ -3,8 +3,9 @@ Imports DevComponents.Editors
 Public Class Form1
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        ' On Error Resume Next means a failed registry call, for example without write access to
-        ' HKEY_CLASSES_ROOT, is skipped and the following lines still run.
+        ' On Error Resume Next means a failed registry call is skipped and the following lines still
+        ' run. Only an entry that can't be created, for example without write access to
+        ' HKEY_CLASSES_ROOT, shows an error and stops.
         On Error Resume Next
         Dim regKey As RegistryKey
         Dim selectKey As RegistryKey
@@ -24,6 +25,10 @@ Public Class Form1
             regKey = Registry.ClassesRoot
             'Create a new subkey that is appended to the "HKEY_CLASSES_ROOT\" key path  
             selectKey = regKey.CreateSubKey("DesktopBackground\shell\" & key)
+            If selectKey Is Nothing Then
+                MessageBox.Show("The Context Menu Could Not Be Created. " & Err.Description, "Error - 7CMenuEditor", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
+            End If
             ' Position is written only for Top, Middle or Bottom. CreateSubKey opens an existing
             ' key of the same name, so with any other choice a Position value already there stays
             ' unchanged.
@@ -52,7 +57,8 @@ Public Class Form1
             ' ExpandString lets environment variables in the icon path expand. An empty icon box
             ' writes an empty Icon value.
             selectKey.SetValue("Icon", key3, RegistryValueKind.ExpandString)
-            selectKey = selectKey.CreateSubKey("Command")
+            selectKey.Close()
+            selectKey = regKey.CreateSubKey("DesktopBackground\shell\" & key & "\Command")
             ' The default value of the Command subkey is the command line the shell runs. Here it
             ' is the bare exe path with no arguments.
             selectKey.SetValue("", key2, RegistryValueKind.String)
@@ -64,12 +70,14 @@ Public Class Form1
             regkey1 = Registry.ClassesRoot
             regKey1 = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True)
             listbox1.items.addrange(regkey1.getsubkeynames)
+            regkey1.Close()
 
             listbox2.items.clear()
             Dim regkey2 As RegistryKey
             regkey2 = Registry.ClassesRoot
             regkey2 = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True)
             listbox2.items.addrange(regkey2.getsubkeynames)
+            regkey2.Close()
         End If
     End Sub
 
@@ -176,11 +184,13 @@ Public Class Form1
         regkey1 = Registry.ClassesRoot
         regKey1 = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True)
         listbox1.items.addrange(regkey1.getsubkeynames)
+        regkey1.Close()
 
         Dim regkey2 As RegistryKey
         regkey2 = Registry.ClassesRoot
         regkey2 = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True)
         listbox2.items.addrange(regkey2.getsubkeynames)
+        regkey2.Close()
 
         Dim item As String
         ' Saved custom browsers are added after the designer items, so they appear below "Add
@@ -263,7 +273,7 @@ Public Class Form1
         End If
         ' TextBox4 is set before Form3 opens, so it holds the selected entry's name while that
         ' dialog is shown.
-        If ListBox1.SelectedItem = 1 Then
+        If ListBox1.SelectedItems.Count = 1 Then
             TextBox4.Text = ListBox1.SelectedItems(0)
             Form3.ShowDialog()
         End If
@@ -294,6 +304,10 @@ Public Class Form1
             regKey = Registry.ClassesRoot
             'Create a new subkey that is appended to the "HKEY_CLASSES_ROOT\" key path  
             selectKey = regKey.CreateSubKey("DesktopBackground\shell\" & keys)
+            If selectKey Is Nothing Then
+                MessageBox.Show("The Context Menu Could Not Be Created. " & Err.Description, "Error - 7CMenuEditor", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Exit Sub
+            End If
             If ComboBox3.Text = "Top" Then
                 selectKey.SetValue("Position", "Top", RegistryValueKind.String)
             Else
@@ -313,7 +327,8 @@ Public Class Form1
                 End If
             End If
             selectKey.SetValue("Icon", key3, RegistryValueKind.ExpandString)
-            selectKey = selectKey.CreateSubKey("Command")
+            selectKey.Close()
+            selectKey = regKey.CreateSubKey("DesktopBackground\shell\" & keys & "\Command")
             selectKey.SetValue("", key1, RegistryValueKind.String)
             selectKey.Close()
             listbox2.items.clear()
@@ -321,12 +336,14 @@ Public Class Form1
             regkey1 = Registry.ClassesRoot
             regKey1 = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True)
             listbox2.items.addrange(regkey1.getsubkeynames)
+            regkey1.Close()
 
             listbox1.items.clear()
             Dim regkey2 As RegistryKey
             regkey2 = Registry.ClassesRoot
             regkey2 = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True)
             listbox1.items.addrange(regkey2.getsubkeynames)
+            regkey2.Close()
         End If
     End Sub
 
@@ -372,6 +389,7 @@ Public Class Form1
     Private Sub Timer3_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer3.Tick
         On Error Resume Next
         If ComboBox2.Items.Count = "0" Then
+            Timer3.Enabled = False
             MessageBox.Show("You Can't Delete the Defaults Browser Process. The Application will be restarted.", "7CMenuEditor - Default Browser Process", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Application.Restart()
         End If
@@ -386,7 +404,7 @@ Public Class Form1
         End If
         ' TextBox8 is set before Form6 opens, so it holds the selected entry's name while that
         ' dialog is shown.
-        If ListBox2.SelectedItem = 1 Then
+        If ListBox2.SelectedItems.Count = 1 Then
             TextBox8.Text = ListBox2.SelectedItems(0)
             Form6.ShowDialog()
         End If
@@ -499,11 +517,13 @@ Public Class Form1
         keys = Registry.ClassesRoot
         keys = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True)
         ListBox1.Items.AddRange(keys.GetSubKeyNames)
+        keys.Close()
         ListBox2.items.clear()
         Dim keys1 As RegistryKey
         keys1 = Registry.ClassesRoot
         keys = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True)
         ListBox2.Items.AddRange(keys.GetSubKeyNames)
+        keys.Close()
     End Sub
 
     Private Sub MenuItem10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem10.Click
@@ -512,6 +532,7 @@ Public Class Form1
         keys2 = Registry.ClassesRoot
         keys2 = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True)
         listbox2.items.addrange(keys2.getsubkeynames)
+        keys2.Close()
 
 
         listbox1.items.clear()
@@ -519,6 +540,7 @@ Public Class Form1
         keys = Registry.ClassesRoot
         keys = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True)
         listbox1.items.addrange(keys.getsubkeynames)
+        keys.Close()
 
     End Sub
 

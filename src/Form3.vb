@@ -40,7 +40,8 @@ Public Class Form3
             selectKey.DeleteValue("Extended", False)
         End If
         selectKey.SetValue("Icon", TextBox2.Text, RegistryValueKind.ExpandString)
-        selectKey = selectKey.CreateSubKey("Command")
+        selectKey.Close()
+        selectKey = Registry.ClassesRoot.CreateSubKey("DesktopBackground\shell\" & EntryName & "\Command")
         selectKey.SetValue("", TextBox1.Text, RegistryValueKind.String)
         selectKey.Close()
         Close()

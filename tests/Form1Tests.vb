@@ -73,6 +73,30 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub CreateThatCannotWriteTheRegistryShowsAnError()
+        Run(Sub(form)
+                ' A file where the entry's key would go makes creating the key fail, as a registry
+                ' this user can't write does.
+                Dim blocked As String = IO.Path.Combine(Environment.GetEnvironmentVariable("MONO_REGISTRY_PATH"), "ClassesRoot", "desktopbackground", "shell", "blocked")
+                IO.File.WriteAllText(blocked, "")
+                form.TextBox1.Text = "blocked"
+                form.TextBox2.Text = App
+                form.TextBox5.Text = "blocked"
+                form.TextBox6.Text = "http://example.org/"
+                form.ComboBox2.SelectedItem = "firefox.exe"
+                For Each create In {form.ButtonX2, form.ButtonX5}
+                    Dim caption As String = Nothing
+                    Answer(AddressOf create.PerformClick, Sub(dialog)
+                                                              caption = dialog.Text
+                                                              dialog.Close()
+                                                          End Sub)
+                    Assert.Equal("Error - 7CMenuEditor", caption)
+                Next
+                IO.File.Delete(blocked)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub CreatingAnExistingEntryRemovesExtendedAndKeepsAnUnchosenPosition()
         Run(Sub(form)
                 Shell.CreateSubKey("notepad").SetValue("Extended", "")
