@@ -117,7 +117,7 @@ Public Class Form1
     ''' Applies one color scheme to this form and to Form2 through Form8. The four theme methods
     ''' must list the same forms, or some windows keep the old scheme.
     ''' </summary>
-    Public Sub AllForms()
+    Public Sub BlueForms()
         Me.Office2007ColorTable = DevComponents.DotNetBar.Rendering.eOffice2007ColorScheme.Blue
         Form2.Office2007ColorTable = DevComponents.DotNetBar.Rendering.eOffice2007ColorScheme.Blue
         Form3.Office2007ColorTable = DevComponents.DotNetBar.Rendering.eOffice2007ColorScheme.Blue
@@ -164,7 +164,7 @@ Public Class Form1
         ' My.Settings.Blue holds the theme name. A value matching none of the four names leaves
         ' the designer's scheme in place.
         If My.Settings.Blue = "Blue" Then
-            AllForms()
+            BlueForms()
             My.Settings.Save()
         End If
         If My.Settings.Blue = "Silver" Then

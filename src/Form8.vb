@@ -18,7 +18,7 @@ Public Class Form8
         My.Settings.Save()
         Select Case ComboBox1.Text
             Case "Blue"
-                Form1.AllForms()
+                Form1.BlueForms()
             Case "Silver"
                 Form1.SilverForms()
             Case "Vista Glass"
