@@ -67,14 +67,12 @@ Public Class Form1
             ' they show the same set of entries.
             listbox1.items.clear()
             Dim regkey1 As RegistryKey
-            regkey1 = Registry.ClassesRoot
             regKey1 = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True)
             listbox1.items.addrange(regkey1.getsubkeynames)
             regkey1.Close()
 
             listbox2.items.clear()
             Dim regkey2 As RegistryKey
-            regkey2 = Registry.ClassesRoot
             regkey2 = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True)
             listbox2.items.addrange(regkey2.getsubkeynames)
             regkey2.Close()
@@ -181,13 +179,11 @@ Public Class Form1
             My.Settings.Save()
         End If
         Dim regkey1 As RegistryKey
-        regkey1 = Registry.ClassesRoot
         regKey1 = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True)
         listbox1.items.addrange(regkey1.getsubkeynames)
         regkey1.Close()
 
         Dim regkey2 As RegistryKey
-        regkey2 = Registry.ClassesRoot
         regkey2 = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True)
         listbox2.items.addrange(regkey2.getsubkeynames)
         regkey2.Close()
@@ -333,14 +329,12 @@ Public Class Form1
             selectKey.Close()
             listbox2.items.clear()
             Dim regkey1 As RegistryKey
-            regkey1 = Registry.ClassesRoot
             regKey1 = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True)
             listbox2.items.addrange(regkey1.getsubkeynames)
             regkey1.Close()
 
             listbox1.items.clear()
             Dim regkey2 As RegistryKey
-            regkey2 = Registry.ClassesRoot
             regkey2 = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True)
             listbox1.items.addrange(regkey2.getsubkeynames)
             regkey2.Close()
@@ -514,13 +508,10 @@ Public Class Form1
     Private Sub MenuItem9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem9.Click
         listbox1.items.clear()
         Dim keys As RegistryKey
-        keys = Registry.ClassesRoot
         keys = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True)
         ListBox1.Items.AddRange(keys.GetSubKeyNames)
         keys.Close()
         ListBox2.items.clear()
-        Dim keys1 As RegistryKey
-        keys1 = Registry.ClassesRoot
         keys = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True)
         ListBox2.Items.AddRange(keys.GetSubKeyNames)
         keys.Close()
@@ -529,7 +520,6 @@ Public Class Form1
     Private Sub MenuItem10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem10.Click
         listbox2.items.clear()
         Dim keys2 As RegistryKey
-        keys2 = Registry.ClassesRoot
         keys2 = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True)
         listbox2.items.addrange(keys2.getsubkeynames)
         keys2.Close()
@@ -537,7 +527,6 @@ Public Class Form1
 
         listbox1.items.clear()
         Dim keys As RegistryKey
-        keys = Registry.ClassesRoot
         keys = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True)
         listbox1.items.addrange(keys.getsubkeynames)
         keys.Close()
