@@ -65,16 +65,16 @@ Public Class Form1
             selectKey.Close()
             ' Both lists are filled from the same DesktopBackground\Shell key, so after a create
             ' they show the same set of entries.
-            listbox1.items.clear()
+            ListBox1.Items.Clear()
             Dim regkey1 As RegistryKey
-            regKey1 = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True)
-            listbox1.items.addrange(regkey1.getsubkeynames)
+            regkey1 = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True)
+            ListBox1.Items.AddRange(regkey1.GetSubKeyNames)
             regkey1.Close()
 
-            listbox2.items.clear()
+            ListBox2.Items.Clear()
             Dim regkey2 As RegistryKey
             regkey2 = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True)
-            listbox2.items.addrange(regkey2.getsubkeynames)
+            ListBox2.Items.AddRange(regkey2.GetSubKeyNames)
             regkey2.Close()
         End If
     End Sub
@@ -135,7 +135,7 @@ Public Class Form1
         Form7.Office2007ColorTable = DevComponents.DotNetBar.Rendering.eOffice2007ColorScheme.Silver
         Form8.Office2007ColorTable = DevComponents.DotNetBar.Rendering.eOffice2007ColorScheme.Silver
     End Sub
-    Public Sub vistaforms()
+    Public Sub VistaForms()
         Me.Office2007ColorTable = DevComponents.DotNetBar.Rendering.eOffice2007ColorScheme.VistaGlass
         Form2.Office2007ColorTable = DevComponents.DotNetBar.Rendering.eOffice2007ColorScheme.VistaGlass
         Form3.Office2007ColorTable = DevComponents.DotNetBar.Rendering.eOffice2007ColorScheme.VistaGlass
@@ -145,7 +145,7 @@ Public Class Form1
         Form7.Office2007ColorTable = DevComponents.DotNetBar.Rendering.eOffice2007ColorScheme.VistaGlass
         Form8.Office2007ColorTable = DevComponents.DotNetBar.Rendering.eOffice2007ColorScheme.VistaGlass
     End Sub
-    Public Sub blackforms()
+    Public Sub BlackForms()
         Me.Office2007ColorTable = DevComponents.DotNetBar.Rendering.eOffice2007ColorScheme.Black
         Form2.Office2007ColorTable = DevComponents.DotNetBar.Rendering.eOffice2007ColorScheme.Black
         Form3.Office2007ColorTable = DevComponents.DotNetBar.Rendering.eOffice2007ColorScheme.Black
@@ -170,22 +170,22 @@ Public Class Form1
             My.Settings.Save()
         End If
         If My.Settings.Blue = "Vista Glass" Then
-            vistaforms()
+            VistaForms()
             My.Settings.Save()
         End If
 
         If My.Settings.Blue = "Black" Then
-            blackforms()
+            BlackForms()
             My.Settings.Save()
         End If
         Dim regkey1 As RegistryKey
-        regKey1 = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True)
-        listbox1.items.addrange(regkey1.getsubkeynames)
+        regkey1 = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True)
+        ListBox1.Items.AddRange(regkey1.GetSubKeyNames)
         regkey1.Close()
 
         Dim regkey2 As RegistryKey
         regkey2 = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True)
-        listbox2.items.addrange(regkey2.getsubkeynames)
+        ListBox2.Items.AddRange(regkey2.GetSubKeyNames)
         regkey2.Close()
 
         Dim item As String
@@ -327,16 +327,16 @@ Public Class Form1
             selectKey = regKey.CreateSubKey("DesktopBackground\shell\" & keys & "\Command")
             selectKey.SetValue("", key1, RegistryValueKind.String)
             selectKey.Close()
-            listbox2.items.clear()
+            ListBox2.Items.Clear()
             Dim regkey1 As RegistryKey
-            regKey1 = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True)
-            listbox2.items.addrange(regkey1.getsubkeynames)
+            regkey1 = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True)
+            ListBox2.Items.AddRange(regkey1.GetSubKeyNames)
             regkey1.Close()
 
-            listbox1.items.clear()
+            ListBox1.Items.Clear()
             Dim regkey2 As RegistryKey
             regkey2 = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True)
-            listbox1.items.addrange(regkey2.getsubkeynames)
+            ListBox1.Items.AddRange(regkey2.GetSubKeyNames)
             regkey2.Close()
         End If
     End Sub
@@ -506,29 +506,29 @@ Public Class Form1
     ''' Reloads both lists from the registry, picking up changes made outside this form.
     ''' </summary>
     Private Sub MenuItem9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem9.Click
-        listbox1.items.clear()
+        ListBox1.Items.Clear()
         Dim keys As RegistryKey
         keys = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True)
         ListBox1.Items.AddRange(keys.GetSubKeyNames)
         keys.Close()
-        ListBox2.items.clear()
+        ListBox2.Items.Clear()
         keys = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True)
         ListBox2.Items.AddRange(keys.GetSubKeyNames)
         keys.Close()
     End Sub
 
     Private Sub MenuItem10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem10.Click
-        listbox2.items.clear()
+        ListBox2.Items.Clear()
         Dim keys2 As RegistryKey
         keys2 = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True)
-        listbox2.items.addrange(keys2.getsubkeynames)
+        ListBox2.Items.AddRange(keys2.GetSubKeyNames)
         keys2.Close()
 
 
-        listbox1.items.clear()
+        ListBox1.Items.Clear()
         Dim keys As RegistryKey
         keys = My.Computer.Registry.ClassesRoot.OpenSubKey("DesktopBackground\Shell", True)
-        listbox1.items.addrange(keys.getsubkeynames)
+        ListBox1.Items.AddRange(keys.GetSubKeyNames)
         keys.Close()
 
     End Sub

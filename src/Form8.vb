@@ -22,9 +22,9 @@ Public Class Form8
             Case "Silver"
                 Form1.SilverForms()
             Case "Vista Glass"
-                Form1.vistaforms()
+                Form1.VistaForms()
             Case "Black"
-                Form1.blackforms()
+                Form1.BlackForms()
         End Select
         Close()
     End Sub
