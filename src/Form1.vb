@@ -382,7 +382,7 @@ Public Class Form1
     ''' </summary>
     Private Sub Timer3_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer3.Tick
         On Error Resume Next
-        If ComboBox2.Items.Count = "0" Then
+        If ComboBox2.Items.Count = 0 Then
             Timer3.Enabled = False
             MessageBox.Show("You Can't Delete the Defaults Browser Process. The Application will be restarted.", "7CMenuEditor - Default Browser Process", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Application.Restart()
